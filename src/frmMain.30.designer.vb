@@ -1,0 +1,60 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cboRegENbuckone_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbuckone_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbuckone_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbuckone_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbuckone_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbuckone_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents gboxVo_BUCK1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxVoActive_BUCK1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRead33 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite33 As System.Windows.Forms.Button
+    Friend WithEvents numUpDnVoActive_BUCK1 As RAA215300.NumericUpDownExt
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents chkAutoWrite_VoActive_BUCK1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtVoActive_BUCK1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents trkBarVoActive_BUCK1 As System.Windows.Forms.TrackBar
+    Friend WithEvents gboxVoSleep_BUCK1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboVoModeSleep_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents btnRead34 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite34 As System.Windows.Forms.Button
+    Friend WithEvents numUpDnVoSleep_BUCK1 As RAA215300.NumericUpDownExt
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents chkAutoWrite_VoSleep_BUCK1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtVoSleep_BUCK1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents trkBarVoSleep_BUCK1 As System.Windows.Forms.TrackBar
+    Friend WithEvents cboVoModeActive_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents cboDelay_PwrOn_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnRead35 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite35 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents cboDelay_PwrOff_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnRead36 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite36 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboDVS_SRdn_BUCK1 As System.Windows.Forms.ComboBox
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents cboDVS_SRup_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents cboSD_SR_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents btnRead37 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite37 As System.Windows.Forms.Button
+    Friend WithEvents cboSS_SR_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox64 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboDchg_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents cboSWfreq_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents cboPhaseSyncEN_BUCK1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents btnRead38 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite38 As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox71 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboDVS_SRdn_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents cboDVS_SRup_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents cboSD_SR_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents btnRead78 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite78 As System.Windows.Forms.Button
+    Friend WithEvents cboSS_SR_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox72 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents cboDelay_PwrOff_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnRead77 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite77 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox74 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents cboDelay_PwrOn_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnRead76 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite76 As System.Windows.Forms.Button
+    Friend WithEvents gboxVo_LDO1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox68 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboDischarge_LDO1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents cboDischarge_LDO2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents cboDischarge_LDO3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents btnRead88 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite88 As System.Windows.Forms.Button
+
+End Class

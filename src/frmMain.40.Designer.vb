@@ -1,0 +1,64 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label302 As System.Windows.Forms.Label
+    Friend WithEvents btnRead41 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite41 As System.Windows.Forms.Button
+    Friend WithEvents numUpDnVoSleep_BUCK2 As NumericUpDownExt
+    Friend WithEvents Label303 As System.Windows.Forms.Label
+    Friend WithEvents chkAutoWrite_VoSleep_BUCK2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents txtVoSleep_BUCK2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents trkBarVoSleep_BUCK2 As System.Windows.Forms.TrackBar
+    Friend WithEvents GroupBox103 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboVoModeActive_BUCK2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents btnRead40 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite40 As System.Windows.Forms.Button
+    Friend WithEvents numUpDnVoActive_BUCK2 As NumericUpDownExt
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents chkAutoWrite_VoActive_BUCK2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label309 As System.Windows.Forms.Label
+    Friend WithEvents txtVoActive_BUCK2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents trkBarVoActive_BUCK2 As System.Windows.Forms.TrackBar
+    Friend WithEvents gboxENABLE_BUCK_2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRead39 As System.Windows.Forms.Button
+    Friend WithEvents btnWrite39 As System.Windows.Forms.Button
+    Friend WithEvents Panel122 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel123 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel124 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel125 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox126 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel126 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel127 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel128 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel129 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents cboRegENbucktwo_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox101 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboDchg_BUCK3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents cboSWfreq_BUCK3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents cboPhaseSyncEN_BUCK3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents btnRead52 As System.Windows.Forms.Button
+
+End Class
