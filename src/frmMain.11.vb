@@ -310,13 +310,13 @@ NextRead:
     ''' <summary>
     ''' Runs whenever the form is closed
     ''' </summary>
-    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' HID cleanup runs before the application exits.
         formclosingHIDtasks()
         Application.Exit()
     End Sub
 
-    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         myBuildCases()
 
         '''''''''HID

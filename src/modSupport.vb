@@ -1,7 +1,9 @@
 Option Strict Off
 Option Explicit On
 Module modSupport
-	Public Declare Sub Sleep Lib "kernel32.dll" (ByVal dwMilliseconds As Integer)
+    Public Sub Sleep(ByVal dwMilliseconds As Integer)
+        System.Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
 
     Public Function getControlFromName(Page As Control, controlName As String) As Control
         Dim found As Boolean = False
