@@ -37,4 +37,18 @@ Public Class LogTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ClearLogAsksFirst()
+        App.Run(Sub(f)
+                    WriteI2C(&H12, 0, 0, &H6C, 0, 1, False, False, False, False, False, 0, 0, False, False)
+                    App.Answer(DialogResult.No)
+                    f.clearlog1.PerformClick()
+                    Assert.NotEmpty(f.listBox_LOG.Items)
+                    App.Answer(DialogResult.Yes)
+                    f.clearlog1.PerformClick()
+                    Assert.Empty(f.listBox_LOG.Items)
+                    Assert.All(App.Messages, Sub(m) Assert.StartsWith("You are about to clear Log.", m))
+                End Sub)
+    End Sub
+
 End Class
