@@ -68,6 +68,7 @@ Public Module modRTC
         AddHandler frmMain.numUpDnAlarm_HoursLSB.ValueChanged, AddressOf numUpDnAlarm_Hours_ValueChanged
         AddHandler frmMain.cboAlarm_HoursAmPm.SelectedIndexChanged, AddressOf numUpDnAlarm_Hours_ValueChanged
         AddHandler frmMain.cboAlarm_HoursFormat.SelectedIndexChanged, AddressOf numUpDnAlarm_Hours_ValueChanged
+        AddHandler frmMain.cboEN_AlarmHours.SelectedIndexChanged, AddressOf numUpDnAlarm_Hours_ValueChanged
 
         AddHandler frmMain.numUpDnAlarm_DateMSB.ValueChanged, AddressOf numUpDnAlarm_Date_ValueChanged
         AddHandler frmMain.numUpDnAlarm_DateLSB.ValueChanged, AddressOf numUpDnAlarm_Date_ValueChanged
@@ -1616,9 +1617,6 @@ Public Module modRTC
         frmMain.cboAlarm_HoursFormat.Enabled = False
         regval = ((CLng(frmMain.numUpDnAlarm_HoursMSB.Value) And &H3L) << 4) + frmMain.numUpDnAlarm_HoursLSB.Value
 
-        If frmMain.cboAlarm_HoursFormat.SelectedIndex = 1 Then        'Check for 24hr
-            regval = regval Or &H80                                 'Set bit 7 to 1 for 24hr mode
-        End If
         If frmMain.cboAlarm_HoursFormat.SelectedIndex = 0 Then        'Check for 12hr
             If frmMain.cboAlarm_HoursAmPm.SelectedIndex = 1 Then      'Check for PM
                 regval = regval Or &H20                             'Set bit 5 to 1 for PM in 12hr mode
