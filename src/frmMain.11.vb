@@ -96,7 +96,7 @@ Partial Public Class frmMain
                             ReadRegClicked_freeze = ValidRegVal(i1)
                             ReadRegClickedBackupString = "btnRead" & ReadRegClicked_freeze
                             Select Case ReadRegClicked_freeze
-                                Case &H58, &H6C, &H6E, &H6F, &H70, &H71, &H86, &H87, &H88, &H89, &H90, &HF7, &HF8, &HFE
+                                Case &H58, &H6C, &H6E, &H6F, &H70, &H71, &H80, &H86, &H87, &H88, &H89, &H90, &HF7, &HF8, &HFE
                                     ReadRegClicked_bytes_freeze = 1
 
                                     ' ReDim takes the upper bound, so a byte count of 1 gives two
@@ -118,7 +118,7 @@ Partial Public Class frmMain
                                     For i = 0 To ReadRegClicked_bytes_freeze - 1
                                         LoadFileData(i) = RegVal2D(ReadRegClicked_freeze + i, 0)
                                     Next i
-                                Case &H7E, &H7F, &H80, &H81, &H82
+                                Case &H7E, &H7F, &H81, &H82
                                     ReadRegClicked_bytes_freeze = 1
 
                                     ReDim LoadFileData(ReadRegClicked_bytes_freeze)
@@ -229,7 +229,7 @@ Partial Public Class frmMain
                             ' The lambda captures LoadFileData and LoadFileGUIupdate. Invoke is
                             ' synchronous, so both are consumed before the next pass reassigns
                             ' them.
-                            invokeLoadFileGUIupdate = New System.Windows.Forms.MethodInvoker(Sub() CallByName(Me, LoadFileGUIupdate, CallType.Method, LoadFileData))
+                            invokeLoadFileGUIupdate = New System.Windows.Forms.MethodInvoker(Sub() CallByName(Me, LoadFileGUIupdate, CallType.Method, LoadFileData, ReadRegClicked_freeze))
                             Call Me.Invoke(invokeLoadFileGUIupdate)
 NextRead:
                         Next i1

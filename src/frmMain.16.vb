@@ -10,11 +10,9 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Shared handler for the enable-block combos. Any change rebuilds the whole register 108 byte
-    ''' and stages it in RegVal2D. Nothing is sent until btnWrite108 is clicked. The
-    ''' cboRegENbuckone_ combos also raise this handler, but only the cboRegENblock_ combos feed the
-    ''' byte.
+    ''' and stages it in RegVal2D. Nothing is sent until btnWrite108 is clicked.
     ''' </summary>
-    Private Sub cboRegEnableBlock_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboRegENbuckone_0.SelectedIndexChanged, cboRegENbuckone_1.SelectedIndexChanged, cboRegENbuckone_2.SelectedIndexChanged, cboRegENbuckone_3.SelectedIndexChanged, cboRegENbuckone_4.SelectedIndexChanged, cboRegENbuckone_5.SelectedIndexChanged, cboRegENbuckone_6.SelectedIndexChanged, cboRegENbuckone_7.SelectedIndexChanged, cboRegENblock_0.SelectedIndexChanged, cboRegENblock_1.SelectedIndexChanged, cboRegENblock_2.SelectedIndexChanged, cboRegENblock_3.SelectedIndexChanged, cboRegENblock_4.SelectedIndexChanged, cboRegENblock_5.SelectedIndexChanged, cboRegENblock_6.SelectedIndexChanged, cboRegENblock_7.SelectedIndexChanged
+    Private Sub cboRegEnableBlock_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboRegENblock_0.SelectedIndexChanged, cboRegENblock_1.SelectedIndexChanged, cboRegENblock_2.SelectedIndexChanged, cboRegENblock_3.SelectedIndexChanged, cboRegENblock_4.SelectedIndexChanged, cboRegENblock_5.SelectedIndexChanged, cboRegENblock_6.SelectedIndexChanged, cboRegENblock_7.SelectedIndexChanged
         wordTemp = New Byte(0) {}
         Dim i As Integer
         i = 108
