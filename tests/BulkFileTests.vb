@@ -78,7 +78,7 @@ Public Class BulkFileTests
         App.Run(Sub(f)
                     f.chkBox_FindAddr_RWall.Checked = False
                     FillChip(Function(r) 0)
-                    For r = 0 To 255
+                    For Each r In ValidRegVal.Concat(Enumerable.Range(0, 20))
                         RegVal2D(r, 0) = CByte(r Xor &HA5)
                     Next
                     f.listBox_LOG.Items.Clear()
