@@ -25,6 +25,8 @@ Public Module App
     End Property
 
     Private Sub Start()
+        ' Mono's file dialogs open on the desktop folder and stop with a message where it is missing.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim ready As New ManualResetEvent(False)
         mainForm = Nothing
         uiThread = New Thread(
@@ -98,7 +100,9 @@ Public Module App
                     form.DialogResult = DialogResult.Cancel
                 Else
                     CType(GetField(dialog, "fileNameComboBox"), Control).Text = path
-                    CType(GetField(dialog, "openSaveButton"), Button).PerformClick()
+                    ' Clicked after this tick returns, so that a message the dialog shows is answered too.
+                    Dim openSave As Button = CType(GetField(dialog, "openSaveButton"), Button)
+                    form.BeginInvoke(New MethodInvoker(AddressOf openSave.PerformClick))
                 End If
             End If
         Next
