@@ -166,7 +166,7 @@ Partial Public Class frmMain
 
 #Region "Manual Write/Read Group Box"
 
-    Private Sub btnBit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBit0.Click, btnBit1.Click, btnBit2.Click, btnBit3.Click, btnBit4.Click, btnBit5.Click, btnBit6.Click, btnBit7.Click, btnBit8.Click, btnBit9.Click, btnBit10.Click
+    Private Sub btnBit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBit0.Click, btnBit1.Click, btnBit2.Click, btnBit3.Click, btnBit4.Click, btnBit5.Click, btnBit6.Click, btnBit7.Click, btnBit8.Click, btnBit9.Click, btnBit10.Click, btnBit11.Click
         Dim myindex As Integer
         Dim i As Integer
         Dim mythreat As Integer = 0
