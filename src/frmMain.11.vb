@@ -313,7 +313,9 @@ NextRead:
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' HID cleanup runs before the application exits.
         formclosingHIDtasks()
-        Application.Exit()
+        ' Application.Exit closes the forms again with ApplicationExitCall; that pass must not
+        ' call it once more.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

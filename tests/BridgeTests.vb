@@ -224,11 +224,20 @@ Public Class BridgeTests
                 End Sub)
     End Sub
 
+    ' The close is cancelled after the program's own handler has run: under Mono the harness
+    ' cannot show a main window again once it has been closed.
     <Fact>
     Public Sub FileExitClosesTheBridge()
         App.Run(Sub(f)
-                    f.mnuExit.PerformClick()
-                    Assert.False(HID.isilhid_isConnected(0))
+                    Dim keepOpen As FormClosingEventHandler = Sub(s, e) e.Cancel = True
+                    AddHandler f.FormClosing, keepOpen
+                    Try
+                        f.mnuExit.PerformClick()
+                        Assert.False(HID.isilhid_isConnected(0))
+                    Finally
+                        RemoveHandler f.FormClosing, keepOpen
+                        f.btnHIDConnect.PerformClick()
+                    End Try
                 End Sub)
     End Sub
 
