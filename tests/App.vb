@@ -34,13 +34,16 @@ Public Module App
                 Dim timer As New Windows.Forms.Timer With {.Interval = 30}
                 AddHandler timer.Tick, AddressOf AnswerDialogs
                 timer.Start()
-                AddHandler Application.Idle,
-                    Sub()
-                        If mainForm Is Nothing AndAlso Application.OpenForms.Count > 0 Then
-                            mainForm = CType(Application.OpenForms(0), frmMain)
-                            ready.Set()
-                        End If
-                    End Sub
+                ' Application.Idle is shared by all threads under Mono: the handler goes once it has fired.
+                Dim onIdle As EventHandler = Nothing
+                onIdle = Sub()
+                             If Application.OpenForms.Count > 0 Then
+                                 RemoveHandler Application.Idle, onIdle
+                                 mainForm = CType(Application.OpenForms(0), frmMain)
+                                 ready.Set()
+                             End If
+                         End Sub
+                AddHandler Application.Idle, onIdle
                 GetType(frmMain).GetMethod("Main", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, Nothing)
             End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
