@@ -91,7 +91,7 @@ Public Module App
                 Dim result As DialogResult = DialogResult.OK
                 If answers.Count > 0 AndAlso TypeOf answers.Peek() Is DialogResult Then
                     result = CType(answers.Dequeue(), DialogResult)
-                ElseIf HasButton(form, DialogResult.Yes) Then
+                ElseIf {MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel}.Contains(CType(GetField(form, "msgbox_buttons"), MessageBoxButtons)) Then
                     result = DialogResult.Yes
                 End If
                 form.DialogResult = result
@@ -110,10 +110,6 @@ Public Module App
             End If
         Next
     End Sub
-
-    Private Function HasButton(ByVal form As Form, ByVal result As DialogResult) As Boolean
-        Return form.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = result)
-    End Function
 
     Private Function GetField(ByVal target As Object, ByVal name As String) As Object
         Dim type As Type = target.GetType()
