@@ -52,7 +52,7 @@ Public Module modGlobal
     Public preventTxtBox As Boolean
     Public preventInputPause As Boolean
 
-    Public isEngineeringMode As Boolean
+    Public isEngineeringMode As Boolean = Environment.GetCommandLineArgs().Contains("/engineering")
     Public isPMIC As Boolean
     Public showEngrForm As Boolean
     Public RepeatStart As Boolean
