@@ -311,9 +311,10 @@ NextRead:
     ''' Runs whenever the form is closed
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' HID cleanup runs before the application exits.
+        ' HID cleanup runs before the application exits. Application.Exit raises FormClosing again
+        ' with ApplicationExitCall, and is called only from the first pass so it does not recurse.
         formclosingHIDtasks()
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
