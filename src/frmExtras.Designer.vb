@@ -731,7 +731,7 @@ Partial Class frmExtras
         Me.btnGetHIDinfo.Name = "btnGetHIDinfo"
         Me.btnGetHIDinfo.Size = New System.Drawing.Size(89, 19)
         Me.btnGetHIDinfo.TabIndex = 3
-        Me.btnGetHIDinfo.Text = "Get DLL Info"
+        Me.btnGetHIDinfo.Text = "Get HID Info"
         Me.btnGetHIDinfo.UseVisualStyleBackColor = True
         '
         'btnGetDLLinfo
@@ -740,7 +740,7 @@ Partial Class frmExtras
         Me.btnGetDLLinfo.Name = "btnGetDLLinfo"
         Me.btnGetDLLinfo.Size = New System.Drawing.Size(89, 19)
         Me.btnGetDLLinfo.TabIndex = 2
-        Me.btnGetDLLinfo.Text = "Get HID Info"
+        Me.btnGetDLLinfo.Text = "Get DLL Info"
         Me.btnGetDLLinfo.UseVisualStyleBackColor = True
         '
         'txtGetHIDinfo
