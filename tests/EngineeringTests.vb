@@ -16,13 +16,6 @@ Public Class EngineeringTests
         Dim shown As Boolean
         App.Run(Sub(f) shown = f.tabBank.TabPages.Contains(f.TabPage99))
         If shown = engineering Then Return
-        ' Mono keeps the Application.Idle handlers of all threads in one list, where the harness's
-        ' handler from the earlier start would take the restarted window's signal: drop it first.
-        Dim driver As Object = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetField("driver", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Dim idle As EventHandler = CType(driver.GetType().GetField("Idle", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(driver), EventHandler)
-        For Each d As EventHandler In idle.GetInvocationList()
-            If d.Method.DeclaringType.DeclaringType Is GetType(App) Then RemoveHandler Application.Idle, d
-        Next
         App.Run(Sub(f) f.Close())
         ' Mono also posts worker completions through one control made on the first UI thread.
         App.Run(Sub(f) GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, f))
