@@ -111,6 +111,17 @@ Public Module App
         Next
     End Sub
 
+    ''' <summary>A main-chip or RTC register as the stand-in holds it.</summary>
+    Public Function ChipRegister(ByVal slave As Byte, ByVal register As Integer) As Integer
+        Dim data(0) As Integer
+        HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False)
+        Return data(0)
+    End Function
+
+    Public Sub SetChipRegister(ByVal slave As Byte, ByVal register As Integer, ByVal value As Integer)
+        HID.isilhid_writeI2C(slave * 2, 1, 1, New Integer() {value}, New Integer() {register}, False)
+    End Sub
+
     Private Function GetField(ByVal target As Object, ByVal name As String) As Object
         Dim type As Type = target.GetType()
         While type IsNot Nothing

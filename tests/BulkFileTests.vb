@@ -9,16 +9,6 @@ Public Class BulkFileTests
 
     Private Const Header As String = "Sr No,Slave Add,R/W,Address,Data,Status,Timestamp"
 
-    Private Function ChipRegister(ByVal slave As Byte, ByVal register As Integer) As Integer
-        Dim data(0) As Integer
-        HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False)
-        Return data(0)
-    End Function
-
-    Private Sub SetChipRegister(ByVal slave As Byte, ByVal register As Integer, ByVal value As Integer)
-        HID.isilhid_writeI2C(slave * 2, 1, 1, New Integer() {value}, New Integer() {register}, False)
-    End Sub
-
     ''' <summary>Sets every main register of ValidRegVal and RTC registers 0-19 on the chip.</summary>
     Private Sub FillChip(ByVal value As Func(Of Integer, Integer))
         For Each r In ValidRegVal

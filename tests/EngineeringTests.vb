@@ -28,7 +28,7 @@ Public Class EngineeringTests
     End Function
 
     Private Shared Sub SetChip(ByVal slave As Integer, ByVal register As Integer, ByVal value As Integer)
-        HID.isilhid_writeI2C(slave * 2, 1, 1, New Integer() {value}, New Integer() {register}, False)
+        SetChipRegister(slave, register, value)
     End Sub
 
     ''' <summary>A bridge setting as the stand-in holds it.</summary>

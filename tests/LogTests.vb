@@ -1,11 +1,5 @@
 Public Class LogTests
 
-    Private Function ChipRegister(ByVal slave As Byte, ByVal register As Integer) As Integer
-        Dim data(0) As Integer
-        HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False)
-        Return data(0)
-    End Function
-
     <Fact>
     Public Sub TransferLineCarriesTheFieldsTheReplayReads()
         App.Run(Sub(f)

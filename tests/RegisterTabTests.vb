@@ -3,13 +3,11 @@ Imports System.Drawing
 Public Class RegisterTabTests
 
     Private Function Chip(ByVal register As Integer) As Integer
-        Dim data(0) As Integer
-        HID.isilhid_readI2C(&H12 * 2, 1, 1, data, New Integer() {register}, False)
-        Return data(0)
+        Return ChipRegister(&H12, register)
     End Function
 
     Private Sub SetChip(ByVal register As Integer, ByVal value As Integer)
-        HID.isilhid_writeI2C(&H12 * 2, 1, 1, New Integer() {value}, New Integer() {register}, False)
+        SetChipRegister(&H12, register, value)
     End Sub
 
     ''' <summary>Register, data and result fields of the newest Log line.</summary>

@@ -1,15 +1,11 @@
 Public Class RtcTests
 
     Private Function Rtc(ParamArray registers() As Integer) As Integer()
-        Return registers.Select(Function(r)
-                                    Dim data(0) As Integer
-                                    HID.isilhid_readI2C(&H6F * 2, 1, 1, data, New Integer() {r}, False)
-                                    Return data(0)
-                                End Function).ToArray()
+        Return registers.Select(Function(r) ChipRegister(&H6F, r)).ToArray()
     End Function
 
     Private Sub SetRtc(ByVal register As Integer, ByVal value As Integer)
-        HID.isilhid_writeI2C(&H6F * 2, 1, 1, New Integer() {value}, New Integer() {register}, False)
+        SetChipRegister(&H6F, register, value)
     End Sub
 
     Private Sub Press(ByVal f As frmMain, ByVal prefix As String, ParamArray registers() As Integer)
