@@ -28,7 +28,7 @@ Public Class ReadWriteLog
                                   "0x" & hexpad(data, If(data > &HFF, 16, 8)), status_message,
                                   If(comm_interface = CBAD_strobe_enum.SPMI, "SPMI", "I2C") & " " & Now.ToString("HH:mm:ss.fff")}
         frmMain.listBox_LOG.Items.Add(String.Join("    ", fields))
-        frmMain.listBox_LOG.SelectedIndex = frmMain.listBox_LOG.Items.Count - 1
+        frmMain.listBox_LOG.TopIndex = frmMain.listBox_LOG.Items.Count - 1
     End Sub
 
     ''' <summary>

@@ -1013,7 +1013,7 @@ Public Module modRTC
     Public Function RTCYearChecker()
         Dim RTCYear As Byte
         If preventChkReadAll = False Then
-            If (frmMain.numUpDnRTC_YearLSB.Value < 10) OrElse (frmMain.numUpDnRTC_YearMSB.Value < 10) Then
+            If (frmMain.numUpDnRTC_YearLSB.Value < 10) AndAlso (frmMain.numUpDnRTC_YearMSB.Value < 10) Then
                 RTCYear = hexpad(((CLng(frmMain.numUpDnRTC_YearMSB.Value) And &HFL) << 4) + frmMain.numUpDnRTC_YearLSB.Value, 11)
             End If
             If (frmMain.numUpDnRTC_YearLSB.Value > 9) OrElse (frmMain.numUpDnRTC_YearMSB.Value > 9) Then

@@ -147,6 +147,28 @@ Public Class BridgeTests
     End Sub
 
     <Fact>
+    Public Sub DefaultEntryPutsTheChipBackAtItsDefaultAddress()
+        App.Run(Sub(f)
+                    f.cboDeviceAddr0.SelectedIndex = &H22
+                    f.btnWrite30.PerformClick()
+                    f.cboDeviceAddr1.SelectedIndex = &H51
+                    f.btnWrite31.PerformClick()
+                    f.cboDeviceAddr0.SelectedIndex = 0
+                    f.btnWrite30.PerformClick()
+                    f.cboDeviceAddr1.SelectedIndex = 0
+                    f.btnWrite31.PerformClick()
+                    Assert.Equal({0, 0}, {ChipRegister(&H12, &H1E), ChipRegister(&H12, &H1F)})
+                    Assert.Equal(&H6F, CInt(I2CRTCaddress))
+                    ReadI2C(I2CRTCaddress, 0, 1, False, 1)
+                    Assert.Equal(0L, status)
+                    f.cboDeviceAddr0.SelectedIndex = &H12
+                    f.btnWrite30.PerformClick()
+                    f.cboDeviceAddr1.SelectedIndex = &H6F
+                    f.btnWrite31.PerformClick()
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FailedAddressWriteKeepsTheOldAddress()
         App.Run(Sub(f)
                     I2Caddress = &H55

@@ -23,6 +23,21 @@ Public Class LogTests
     End Sub
 
     <Fact>
+    Public Sub RepeatedEnterReplaysTheLogUpward()
+        App.Run(Sub(f)
+                    WriteI2C(&H12, 0, 0, &H21, 0, &HB, False, False, False, False, False, 0, 0, False, False)
+                    WriteI2C(&H12, 0, 0, &H25, 0, &H55, False, False, False, False, False, 0, 0, False, False)
+                    WriteI2C(&H12, 0, 0, &H25, 0, 0, False, False, False, False, False, 0, 0, False, False)
+                    SetChipRegister(&H12, &H21, 0)
+                    f.listBox_LOG.SelectedIndex = f.listBox_LOG.Items.Count - 2
+                    For i = 1 To 2
+                        f.GetType().GetMethod("listBox_LOG_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.listBox_LOG, New KeyEventArgs(Keys.Enter)})
+                    Next
+                    Assert.Equal({&HB, &H55}, {ChipRegister(&H12, &H21), ChipRegister(&H12, &H25)})
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FailedReadIsLoggedAsNack()
         App.Run(Sub(f)
                     ReadI2C(&H55, 0, &H20, False, 1, False, False, True)

@@ -183,10 +183,12 @@ Public Class RtcTests
                      Bcd(f.numUpDnRTC_MonthMSB, f.numUpDnRTC_MonthLSB, &H13)
                      f.cboRTC_DateDay.SelectedIndex = 7
                      Bcd(f.numUpDnRTC_HoursMSB, f.numUpDnRTC_HoursLSB, &H13)
+                     Bcd(f.numUpDnRTC_YearMSB, f.numUpDnRTC_YearLSB, &H2A)
                      Dim check As String = "Entered. Please check the format before proceeding. "
                      Assert.Equal({"Invalid RTC Seconds " & check & "60 seconds identified", "Invalid character indentified in RTC Minutes.",
                                    "Invalid RTC Month " & check & "0 month identified", "Invalid RTC Month " & check & "13 month identified",
-                                   "Invalid RTC Day identified ", "Invalid RTC Hours " & check & "13 hours in 12 hour format identified"}, App.Messages)
+                                   "Invalid RTC Day identified ", "Invalid RTC Hours " & check & "13 hours in 12 hour format identified",
+                                   "Invalid character indentified in RTC Year."}, App.Messages)
                  End Sub)
     End Sub
 

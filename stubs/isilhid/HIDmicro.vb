@@ -275,9 +275,9 @@ Namespace isilhid
                 Case &HF7, &HF8
                     Return                                  ' chip ID and HW revision are read only
                 Case &H1E
-                    mainChip.Addr = v And &H7F              ' main chip moves to the new address
+                    mainChip.Addr = If((v And &H7F) = 0, &H12, v And &H7F)   ' main chip moves; 0 is its default 0x12
                 Case &H1F
-                    rtc.Addr = v And &H7F                   ' RTC moves to the new address
+                    rtc.Addr = If((v And &H7F) = 0, &H6F, v And &H7F)        ' RTC moves; 0 is its default 0x6F
                 Case &HBD
                     FeedKey(v)
                 Case &HBF
