@@ -114,8 +114,13 @@ Public Module App
     ''' <summary>A main-chip or RTC register as the stand-in holds it.</summary>
     Public Function ChipRegister(ByVal slave As Byte, ByVal register As Integer) As Integer
         Dim data(0) As Integer
-        HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False)
+        Assert.Equal(0, HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False))
         Return data(0)
+    End Function
+
+    ''' <summary>A setting the bridge was last given.</summary>
+    Public Function Bridge(ByVal name As String) As Object
+        Return GetField(HID, name)
     End Function
 
     Public Sub SetChipRegister(ByVal slave As Byte, ByVal register As Integer, ByVal value As Integer)

@@ -3,17 +3,6 @@ Imports System.Reflection
 
 Public Class BridgeTests
 
-    Private Shared Function ChipRegister(ByVal slave As Integer, ByVal register As Integer) As Integer
-        Dim data(0) As Integer
-        Assert.Equal(0, HID.isilhid_readI2C(slave * 2, 1, 1, data, New Integer() {register}, False))
-        Return data(0)
-    End Function
-
-    ' A setting the bridge was last given.
-    Private Shared Function Bridge(ByVal name As String) As Object
-        Return GetType(isilhid.HIDmicro).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(HID)
-    End Function
-
     Private Shared Sub ShowGeneral(ByVal f As frmMain)
         f.tabBank.SelectedTab = f.TabPage90
     End Sub
@@ -136,6 +125,14 @@ Public Class BridgeTests
                         Assert.Equal(&H15, ReadI2C(I2Caddress, 0, &HF7, False, 1)(0))
                         ReadI2C(I2CRTCaddress, 0, 1, False, 1)
                         Assert.Equal(0L, status)
+                        f.cboDeviceAddr0.SelectedIndex = 0                  ' the default entries store 0
+                        f.btnWrite30.PerformClick()
+                        f.cboDeviceAddr1.SelectedIndex = 0
+                        f.btnWrite31.PerformClick()
+                        Assert.Equal({0, 0}, {ChipRegister(&H12, &H1E), ChipRegister(&H12, &H1F)})
+                        Assert.Equal(&H6F, CInt(I2CRTCaddress))
+                        ReadI2C(I2CRTCaddress, 0, 1, False, 1)
+                        Assert.Equal(0L, status)
                     Finally
                         f.cboDeviceAddr1.SelectedIndex = &H6F
                         f.btnWrite31.PerformClick()
@@ -143,28 +140,6 @@ Public Class BridgeTests
                         f.btnWrite30.PerformClick()
                     End Try
                     Assert.Equal({&H12, &H6F}, {ChipRegister(&H12, &H1E), ChipRegister(&H12, &H1F)})
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub DefaultEntryPutsTheChipBackAtItsDefaultAddress()
-        App.Run(Sub(f)
-                    f.cboDeviceAddr0.SelectedIndex = &H22
-                    f.btnWrite30.PerformClick()
-                    f.cboDeviceAddr1.SelectedIndex = &H51
-                    f.btnWrite31.PerformClick()
-                    f.cboDeviceAddr0.SelectedIndex = 0
-                    f.btnWrite30.PerformClick()
-                    f.cboDeviceAddr1.SelectedIndex = 0
-                    f.btnWrite31.PerformClick()
-                    Assert.Equal({0, 0}, {ChipRegister(&H12, &H1E), ChipRegister(&H12, &H1F)})
-                    Assert.Equal(&H6F, CInt(I2CRTCaddress))
-                    ReadI2C(I2CRTCaddress, 0, 1, False, 1)
-                    Assert.Equal(0L, status)
-                    f.cboDeviceAddr0.SelectedIndex = &H12
-                    f.btnWrite30.PerformClick()
-                    f.cboDeviceAddr1.SelectedIndex = &H6F
-                    f.btnWrite31.PerformClick()
                 End Sub)
     End Sub
 

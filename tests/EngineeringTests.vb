@@ -21,21 +21,6 @@ Public Class EngineeringTests
         App.Run(Sub(f) GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, f))
     End Sub
 
-    Private Shared Function Chip(ByVal slave As Integer, ByVal register As Integer) As Integer
-        Dim d(0) As Integer
-        Assert.Equal(0, HID.isilhid_readI2C(slave * 2, 1, 1, d, New Integer() {register}, False))
-        Return d(0)
-    End Function
-
-    Private Shared Sub SetChip(ByVal slave As Integer, ByVal register As Integer, ByVal value As Integer)
-        SetChipRegister(slave, register, value)
-    End Sub
-
-    ''' <summary>A bridge setting as the stand-in holds it.</summary>
-    Private Shared Function Bridge(ByVal name As String) As Object
-        Return GetType(isilhid.HIDmicro).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(HID)
-    End Function
-
     ''' <summary>Runs test code with the engineering-mode main window and an open frmExtras.</summary>
     Private Shared Sub WithExtras(ByVal action As Action(Of frmExtras), Optional ByVal dir As String = Nothing)
         StartIn(True)
@@ -117,9 +102,9 @@ Public Class EngineeringTests
                     f.chkListBoxEEwrite.SetItemChecked(2, True)
                     f.chkListBoxEEwrite.SelectedIndex = 2
                     f.btnCNTLBYTE1.PerformClick()
-                    Assert.Equal(&H6, Chip(&H12, &HFF))
+                    Assert.Equal(&H6, ChipRegister(&H12, &HFF))
                     f.btnCNTLBYTE0.PerformClick()
-                    Assert.Equal(&H7, Chip(&H12, &HFF))
+                    Assert.Equal(&H7, ChipRegister(&H12, &HFF))
                     f.chkListBoxEEwrite.SetItemChecked(1, False)
                     f.chkListBoxEEwrite.SetItemChecked(2, False)
                     f.chkListBoxEEwrite.SelectedIndex = 1
@@ -148,17 +133,17 @@ Public Class EngineeringTests
         File.WriteAllLines(script, {"Sr No,Slave Add,R/W,Address,Data,Status,Interface", "1,0x55,WRITE,0x6C,0x11,OK,I2C", "2,0x12,WRITE,0x6C,0x22,OK,I2C"})
         StartIn(True)
         App.Run(Sub(f)
-                    SetChip(&H12, &H6C, 0)
+                    SetChipRegister(&H12, &H6C, 0)
                     f.cboScript_NACK_Setup.SelectedIndex = 0
                     App.Answer(script)
                     f.btnScriptPath.PerformClick()
-                    Assert.Equal(0, Chip(&H12, &H6C))
+                    Assert.Equal(0, ChipRegister(&H12, &H6C))
                     Assert.Contains("Got I2C NACK. Script routine terminated at line::2", App.Messages)
                     f.cboScript_NACK_Setup.SelectedIndex = 1
                     App.Messages.Clear()
                     App.Answer(script)
                     f.btnScriptPath.PerformClick()
-                    Assert.Equal(&H22, Chip(&H12, &H6C))
+                    Assert.Equal(&H22, ChipRegister(&H12, &H6C))
                     Assert.Equal("File Load completed", App.Messages.Last())
                 End Sub)
     End Sub
@@ -190,7 +175,7 @@ Public Class EngineeringTests
         WithExtras(Sub(x)
                        x.btnTestModeAccess0.PerformClick()
                        Assert.Equal("Test Mode Enabled", x.lblInTestMode.Text)
-                       SetChip(&H1D, &HB0, &H33)
+                       SetChipRegister(&H1D, &HB0, &H33)
                        Ctl(Of Button)(x, "btnReadTestRegn1").PerformClick()
                        Assert.Equal(&H33, Ctl(Of NumericUpDown)(x, "txtUpDnRegLSBn1").Value)
                        Assert.Empty(App.Messages)
@@ -211,7 +196,7 @@ Public Class EngineeringTests
                        Ctl(Of CheckBox)(x, "chkRegBit2").Checked = True
                        Ctl(Of CheckBox)(x, "chkRegBit1").Checked = True
                        Ctl(Of Button)(x, "btnWriteTestRegn0").PerformClick()
-                       Assert.Equal(&H6, Chip(&H1D, &HFF))
+                       Assert.Equal(&H6, ChipRegister(&H1D, &HFF))
                        x.btnTestModeAccess1.PerformClick()
                        Assert.Empty(App.Messages)
                    End Sub)
@@ -225,15 +210,15 @@ Public Class EngineeringTests
                            Ctl(Of NumericUpDown)(x, "txtUpDnRegLSBn" & i).Value = i + 1
                        Next
                        x.btnAllTrim0.PerformClick()
-                       Assert.Equal({1, 2, 3}, {Chip(&H1D, &HFF), Chip(&H1D, &HB0), Chip(&H1D, &H95)})
-                       SetChip(&H1D, &H95, &H44)
+                       Assert.Equal({1, 2, 3}, {ChipRegister(&H1D, &HFF), ChipRegister(&H1D, &HB0), ChipRegister(&H1D, &H95)})
+                       SetChipRegister(&H1D, &H95, &H44)
                        x.btnAllTrim1.PerformClick()
                        Assert.Equal(&H44, Ctl(Of NumericUpDown)(x, "txtUpDnRegLSBn2").Value)
                        x.btnAllTrim2.PerformClick()
-                       Assert.Equal(&H4, Chip(&H1D, &HFF))
+                       Assert.Equal(&H4, ChipRegister(&H1D, &HFF))
                        x.chkProgram_Customer.Checked = True
                        x.btnAllTrim2.PerformClick()
-                       Assert.Equal(&H6, Chip(&H1D, &HFF))
+                       Assert.Equal(&H6, ChipRegister(&H1D, &HFF))
                        x.btnTestModeAccess1.PerformClick()
                        Assert.Empty(App.Messages)
                    End Sub)
@@ -258,8 +243,8 @@ Public Class EngineeringTests
                        x.txtUpDnManualAddr.Value = &H40
                        x.btnManQuickSet4.PerformClick()
                        x.btnWriteWord.PerformClick()
-                       Assert.Equal(&H55, Chip(&H1D, &H40))
-                       SetChip(&H1D, &H40, &H81)
+                       Assert.Equal(&H55, ChipRegister(&H1D, &H40))
+                       SetChipRegister(&H1D, &H40, &H81)
                        x.btnReadWord.PerformClick()
                        Assert.True(Ctl(Of CheckBox)(x, "chkTestWord7").Checked AndAlso x.txtUpDnManualLSB.Value = &H81)
                        x.btnTestModeAccess1.PerformClick()

@@ -11,29 +11,19 @@ Public Class LogTests
     End Sub
 
     <Fact>
-    Public Sub EnterOnALogLineRepeatsThatTransfer()
+    Public Sub EnterOnALogLineRepeatsThatTransferThenTheOneAbove()
         App.Run(Sub(f)
+                    WriteI2C(&H12, 0, 0, &H21, 0, &HB, False, False, False, False, False, 0, 0, False, False)
                     WriteI2C(&H12, 0, 0, &H6C, 0, &H33, False, False, False, False, False, 0, 0, False, False)
                     Dim line As Integer = f.listBox_LOG.Items.Count - 1
                     WriteI2C(&H12, 0, 0, &H6C, 0, &H44, False, False, False, False, False, 0, 0, False, False)
-                    f.listBox_LOG.SelectedIndex = line
-                    f.GetType().GetMethod("listBox_LOG_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.listBox_LOG, New KeyEventArgs(Keys.Enter)})
-                    Assert.Equal(&H33, ChipRegister(&H12, &H6C))
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub RepeatedEnterReplaysTheLogUpward()
-        App.Run(Sub(f)
-                    WriteI2C(&H12, 0, 0, &H21, 0, &HB, False, False, False, False, False, 0, 0, False, False)
-                    WriteI2C(&H12, 0, 0, &H25, 0, &H55, False, False, False, False, False, 0, 0, False, False)
-                    WriteI2C(&H12, 0, 0, &H25, 0, 0, False, False, False, False, False, 0, 0, False, False)
                     SetChipRegister(&H12, &H21, 0)
-                    f.listBox_LOG.SelectedIndex = f.listBox_LOG.Items.Count - 2
-                    For i = 1 To 2
-                        f.GetType().GetMethod("listBox_LOG_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.listBox_LOG, New KeyEventArgs(Keys.Enter)})
-                    Next
-                    Assert.Equal({&HB, &H55}, {ChipRegister(&H12, &H21), ChipRegister(&H12, &H25)})
+                    f.listBox_LOG.SelectedIndex = line
+                    Dim enter = Sub() f.GetType().GetMethod("listBox_LOG_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.listBox_LOG, New KeyEventArgs(Keys.Enter)})
+                    enter()
+                    Assert.Equal(&H33, ChipRegister(&H12, &H6C))
+                    enter()
+                    Assert.Equal({&HB, &H33}, {ChipRegister(&H12, &H21), ChipRegister(&H12, &H6C)})
                 End Sub)
     End Sub
 
