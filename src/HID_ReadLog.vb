@@ -69,14 +69,14 @@ Public Class HID_ReadLog
                 ' UARTReadOptions 2 logs every report, 1 logs only &H41 to &H43, and 0 logs only
                 ' the reads &H42 and &H43.
                 If UARTReadOptions = 2 Then
-                    For index = 0 To data(2) + 2
+                    For index = 0 To Math.Min(If(data(1) = &H42 Or data(1) = &H43, data(3) + 3, data(2) + 2), data.Length - 1)
                         line1 = line1 + hexpad(data(index), 8) + ", "
 
                     Next
                     frmMain.listBox_HID.Items.Add(String.Format(line1))
                     frmMain.listBox_HID.SelectedIndex = frmMain.listBox_HID.Items.Count - 1
                 ElseIf UARTReadOptions = 1 AndAlso (data(1) = &H41 Or data(1) = &H42 Or data(1) = &H43) Then
-                    For index = 0 To data(2) + 2
+                    For index = 0 To If(data(1) = &H41, data(2) + 2, data(3) + 3)
                         line1 = line1 + hexpad(data(index), 8) + ", "
 
                     Next
@@ -84,7 +84,7 @@ Public Class HID_ReadLog
                     frmMain.listBox_HID.SelectedIndex = frmMain.listBox_HID.Items.Count - 1
 
                 ElseIf UARTReadOptions = 0 AndAlso (data(1) = &H42 Or data(1) = &H43) Then
-                    For index = 0 To data(2) + 2
+                    For index = 0 To data(3) + 3
                         line1 = line1 + hexpad(data(index), 8) + ", "
 
                     Next
