@@ -143,7 +143,7 @@ Module UARTModule
             uart_message(i) = DataArray(i - 5)
         Next
         If CRCenable = True Then
-            Dim crc_calc As New RAA215300.seedgeneration(old_seed = &HFF, &H0, DataArray, DataArray.Length - 1)
+            Dim crc_calc As New RAA215300.seedgeneration(&HFF, &H0, DataArray, DataArray.Length - 1)
             CRC = crc_calc.calculate_CRC_loop()
             ' With CRC on, the CRC sits just before EOF, and the length byte counts it as one
             ' extra data byte.
