@@ -200,7 +200,7 @@ Partial Public Class frmExtras
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class frmExtras
             HID.isilhid_setGPIOvalue(GPIOvalue, GPIOpinout)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
