@@ -479,6 +479,9 @@ Partial Public Class frmExtras
             MsgBox(axException.Message & vbCrLf _
                    & axException.Source() & vbCrLf _
                    & axException.StackTrace())
+        Finally
+            If Not MyLoadFileTFP Is Nothing Then MyLoadFileTFP.Close()
+            preventInputPause = False
         End Try
     End Sub
 
@@ -538,9 +541,14 @@ Partial Public Class frmExtras
                         For Index = LBound(RegVal2D, 1) + 1 To 256              ', first entry index starts at 1
                             'NOTE only register values saved here not CACHE VALUES
                             tmp = RegVal2D(Index - 1, 0)
-                            ' Only column 0 is written. PadLeft only pads, so 10 becomes "0a",
+                            ' In one-byte mode only column 0 is written; in two-byte mode column 1
+                            ' follows it. PadLeft only pads, so 10 becomes "0a",
                             ' while a value above FF keeps all its digits.
-                            MySaveFileSR.WriteLine(Hex(tmp).ToString.ToLower.PadLeft(2, "0"c))      ' Need leading 0, use second form of Padleft
+                            If TwoByteWrite Then
+                                MySaveFileSR.WriteLine(Hex(tmp).ToString.ToLower.PadLeft(2, "0"c) & Hex(RegVal2D(Index - 1, 1)).ToString.ToLower.PadLeft(2, "0"c))
+                            Else
+                                MySaveFileSR.WriteLine(Hex(tmp).ToString.ToLower.PadLeft(2, "0"c))      ' Need leading 0, use second form of Padleft
+                            End If
                         Next Index
                     Else
                         Dim Index As Integer
@@ -673,6 +681,12 @@ Partial Public Class frmExtras
             MsgBox(axException.Message & vbCrLf _
                    & axException.Source() & vbCrLf _
                    & axException.StackTrace())
+        Finally
+            If Not MyLoadFileTFP Is Nothing Then
+                MyLoadFileTFP.Close()
+                Me.Text = oldForm1Text
+                preventInputPause = False
+            End If
         End Try
     End Sub
 
