@@ -286,6 +286,7 @@ Partial Public Class frmExtras
                 myAdr = RegAddr
             End If
             If frmMain.cboInterfaceSel.SelectedIndex > 0 Then
+                Exit Sub
             Else
                 myVar = ReadReg(myAdr, TwoByteWrite)
             End If
@@ -360,7 +361,7 @@ Partial Public Class frmExtras
             ReadReg = var
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & ex.Source & vbCrLf & ex.StackTrace)
-            ReadReg = 0
+            ReadReg = New Byte(If(WriteTwoByte, 1, 0)) {}
         End Try
 
     End Function
