@@ -161,6 +161,7 @@ Partial Public Class frmExtras
 
                     Dim regVals() As Byte
                     If frmMain.cboInterfaceSel.SelectedIndex > 0 Then
+                        Continue For
                     Else
                         regVals = ReadReg(intReg, TwoByteWrite)
                         If status <> 0 Then Exit Sub
