@@ -151,6 +151,13 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If Not file Is Nothing Then
+                Try
+                    file.Close()
+                Catch
+                End Try
+            End If
         End Try
 
     End Sub
