@@ -238,7 +238,7 @@ NextRead:
                         MsgBox("LoadFileGUIupdate exception")
                         ' The exception is rethrown to the outer handler, which shows the details.
                         ' The steps after this block do not run.
-                        Throw SGex
+                        Throw
                     End Try
 
 
@@ -281,10 +281,11 @@ NextRead:
 
                     Catch SGex As Exception
                         MsgBox("LoadFileGUIupdate (Test/trim) exception")
-                        Throw SGex
+                        Throw
                     End Try
 
                     MyReader.Close()
+                    MyReader = Nothing
                     Me.Text = BackupTitle
                     preventInputPause = False
                     ' The second pass collects objects released by finalizers that ran after the
@@ -304,6 +305,12 @@ NextRead:
 
         Catch ex As Exception
             MsgBox(ex.Message + vbCrLf + ex.Source + vbCrLf + ex.StackTrace)
+        Finally
+            If Not MyReader Is Nothing Then
+                MyReader.Close()
+                Me.Text = BackupTitle
+                preventInputPause = False
+            End If
         End Try
     End Sub
 
