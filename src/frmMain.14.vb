@@ -95,9 +95,14 @@ Partial Public Class frmMain
     ''' 0x04 and item 2 is 0x02, so items 0 and 2 give 0x0A. Bit 0 is never set here; the load
     ''' button adds it.
     ''' </summary>
-    Private Sub chkListBoxEEwrite_SelectedIndexChanged(sender As Object, e As EventArgs) Handles chkListBoxEEwrite.SelectedValueChanged
+    Private Sub chkListBoxEEwrite_SelectedIndexChanged(sender As Object, e As EventArgs) Handles chkListBoxEEwrite.SelectedValueChanged, chkListBoxEEwrite.ItemCheck
         Dim cntlbyte As Byte = 0
-        For Each selectedIndex As Integer In chkListBoxEEwrite.CheckedIndices
+        ' ItemCheck is raised before the list records the new state, so the changing item uses NewValue.
+        Dim ice As ItemCheckEventArgs = TryCast(e, ItemCheckEventArgs)
+        For selectedIndex As Integer = 0 To chkListBoxEEwrite.Items.Count - 1
+            Dim isChecked As Boolean = chkListBoxEEwrite.GetItemChecked(selectedIndex)
+            If ice IsNot Nothing AndAlso ice.Index = selectedIndex Then isChecked = (ice.NewValue <> CheckState.Unchecked)
+            If Not isChecked Then Continue For
             If selectedIndex = 0 Then cntlbyte += 8
             If selectedIndex = 1 Then cntlbyte += 4
             If selectedIndex = 2 Then cntlbyte += 2
