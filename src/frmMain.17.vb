@@ -778,10 +778,10 @@ Partial Public Class frmMain
         If myctrl.Name.Contains("six") Then btn_cnt = "six"
 
         For i = 0 To 7
-            ' Only the color is read, and red sets bit i. Names follow btnFAULT, the group word,
+            ' Only the color is read; red sets bit i, except FAULT5 bit 0, where lime sets it. Names follow btnFAULT, the group word,
             ' _LATCH_ and the bit; btnFAULTthree_LATCH_4, for example, is bit 4 of 0x5B. All eight
             ' buttons of the group must exist.
-            If CType(getControlFromName(Me, "btnFAULT" & btn_cnt & "_LATCH_" & i), Button).BackColor = Color.Red Then data_byte = data_byte Or (1 << i)
+            If CType(getControlFromName(Me, "btnFAULT" & btn_cnt & "_LATCH_" & i), Button).BackColor = If(btn_cnt = "five" AndAlso i = 0, Color.Lime, Color.Red) Then data_byte = data_byte Or (1 << i)
         Next i
 
         data_bytes(0) = data_byte
