@@ -261,6 +261,7 @@ Partial Public Class frmMain
 			doSPMI.CMD_ext_reg_read_long(SPMIaddress, realindex, 0, 0, 0, 0)
 		Else
 			temp_byte = ReadI2C(I2Caddress, 0, index, False, 1, False, False, False)
+			RegVal2D(index, 0) = temp_byte(0)
 			UpdateDisplay_Reg8199(temp_byte, index)
 		End If
 		
