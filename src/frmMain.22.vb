@@ -609,10 +609,10 @@ Partial Public Class frmMain
                 ' bit 1. Example: 0x18B read as 0x01 with cached 0x18E = 0x80 gives 0x01 Or (0x80
                 ' >> 6) = 0x03, so both combos show 1. The partner register comes from the cache,
                 ' so it shows its last cached value.
-                If index = &H18B Then temp(0) = CType(databyte(0) Or ((RegVal2D(&H18E, 0) And &H80) >> 6), Byte)
+                If index = &H18B Then temp(0) = CType((databyte(0) And &H1) Or ((RegVal2D(&H18E, 0) And &H80) >> 6), Byte)
                 ' Reading 0x18E shifts its bit 7 down to bit 1 and takes bit 0 from the cached
                 ' 0x18B. The I2C read path stores the new byte in the cache before this runs.
-                If index = &H18E Then temp(0) = CType(((databyte(0) And &H80) >> 6) Or RegVal2D(&H18B, 0), Byte)
+                If index = &H18E Then temp(0) = CType(((databyte(0) And &H80) >> 6) Or (RegVal2D(&H18B, 0) And &H1), Byte)
                 ProcessControlsRecrurseCONFIG(gboxEVENT5, temp, which_cbo)
             End If
 
