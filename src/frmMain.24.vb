@@ -481,6 +481,7 @@ Partial Public Class frmMain
 
 
         Catch ex As Exception
+            MsgBox("Reading GPIO failed: " & ex.Message)
         End Try
     End Sub
 
@@ -493,6 +494,7 @@ Partial Public Class frmMain
         Try
             CType(HID, isilhid._HIDmicro).isilhid_setGPIOvalue(gpioA, gpioB)
         Catch ex As Exception
+            MsgBox("Writing GPIO failed: " & ex.Message)
         End Try
     End Sub
 #End Region
