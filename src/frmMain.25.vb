@@ -286,6 +286,7 @@ EndDump:
         Dim linetoparse As String, slicedstring As String, parsedstring() As String
         Dim attemptmsgboxresult As MsgBoxResult
         If e.KeyCode = Keys.Enter Then
+            If listBox_LOG.SelectedItem Is Nothing Then Return
             linetoparse = listBox_LOG.SelectedItem
             ' Runs of two or more spaces become commas, so a padded log line splits into the same
             ' fields as a script line. Field 1 is the slave address, field 2 is READ or WRITE,
@@ -551,6 +552,8 @@ nextline:
                             linecount += 1
                         Catch exScriptFileRead As Exception
                             MsgBox("Script File read exception")
+                            newFileParser.Close()
+                            Me.Text = enteredFormBackTitle
                             Throw exScriptFileRead
                         End Try
                         ' The loop count resets to 1 for every line, so a count set in field 7
