@@ -269,7 +269,7 @@ Partial Public Class frmMain
                             'First byte is other than a Read Report (66)
                         End If
                         Dim HIDreport As String = ""
-                        For i = 0 To ReadReportBuffer(2) + 2
+                        For i = 0 To Math.Min(ReadReportBuffer(2) + 2, ReadReportBuffer.Length - 1)
                             HIDreport = HIDreport & hexpad(ReadReportBuffer(i), 8) & " , "
                         Next
                     Else
