@@ -14,8 +14,8 @@ Partial Public Class frmMain
         Try
             Select Case m.Msg
                 Case WM_DEVICECHANGE
-                    HIDchangedWParam = m.WParam.ToInt32
-                    HIDchangedLParam = m.LParam.ToInt32
+                    HIDchangedWParam = m.WParam.ToInt64
+                    HIDchangedLParam = m.LParam.ToInt64
                     ' Only a change that the HID check accepts triggers a reconnect; other device
                     ' changes are ignored.
                     If (HID.isilhid_systemHIDchanged(HIDchangedWParam, HIDchangedLParam)) Then
@@ -26,10 +26,12 @@ Partial Public Class frmMain
 
                     End If
             End Select
+        Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine("WndProc device change handling failed: " + ex.ToString)
+        Finally
             ' Every message, including device changes, must still reach the base form for normal
             ' window handling.
             MyBase.WndProc(m)
-        Catch ex As Exception
         End Try
     End Sub
     Public Async Sub DoAsync()
@@ -43,10 +45,14 @@ Partial Public Class frmMain
             Throw ioe
         Catch ex As Exception
             MsgBox("DoAsync exception")
-            Throw ex
+            Me.Invoke(CType(Sub()
+                                With btnAsync
+                                    .BackColor = Color.OrangeRed
+                                    .Enabled = True
+                                End With
+                            End Sub, MethodInvoker))
         End Try
-        ' Reached only when the loop finishes without an exception, since both catch blocks
-        ' rethrow.
+        ' Not reached when the invalid operation catch block rethrows.
         cts = Nothing
     End Sub
     ''' <summary>
