@@ -226,10 +226,8 @@ Module modGlobalSub
         ' Pads on the left to PadSize hex digits: "A3" with PadSize 4 becomes "00A3", which gives
         ' "0000000010100011".
         num = num.PadLeft(PadSize, "0")
-        MsgBox(num)
-        MsgBox(PadSize)
         Dim ret As String = ""
-        For i = 0 To PadSize - 1
+        For i = 0 To num.Length - 1
             ' for each hex character
             '       Integer with value of given hex character
             ' current bit mask
