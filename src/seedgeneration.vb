@@ -211,7 +211,7 @@ Public Class seedgeneration
     ''' not exceed the array length.
     ''' </summary>
     Public Function calculate_CRC_loop() As Integer
-        Dim i As UInt16
+        Dim i As Integer
 
         i = 0
         For i = 0 To length_data - 1
