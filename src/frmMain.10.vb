@@ -73,7 +73,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Writes column 0 of RegVal2D, or of dumpRegVal2D when DoDump is True, one line per row.
+    ''' Writes column 0 of RegVal2D (then column 1 in two-byte mode), or of dumpRegVal2D when DoDump is True, one line per row.
     ''' Cancelling the dialog writes nothing and shows nothing. Any exception is shown in a message
     ''' box and not rethrown.
     ''' </summary>
@@ -124,6 +124,7 @@ Partial Public Class frmMain
                             ' Two-digit output holds only for values 0 to 255, since PadLeft pads
                             ' but never truncates. For example, 10 gives "A", then "a", then "0a".
                             tmpHexStrLCase = Hex(tmpByte).ToString.ToLower.PadLeft(2, "0"c)
+                            If TwoByteWrite Then tmpHexStrLCase &= Hex(RegVal2D(i - 1, 1)).ToString.ToLower.PadLeft(2, "0"c)
                             file.WriteLine(tmpHexStrLCase)          'file open for write (normal viewing)
                         Next i
                     Else
