@@ -177,6 +177,7 @@ Public Class BulkFileTests
                     App.Answer(NewPath("00", "zz"))
                     f.mnuFileOpen.PerformClick()
                     Assert.StartsWith("Could not find any recognizable digits.", Assert.Single(App.Messages))
+                    Assert.DoesNotContain("Processing", f.Text)
                 End Sub)
     End Sub
 

@@ -110,6 +110,10 @@ Public Class EngineeringTests
                     f.chkListBoxEEwrite.SelectedIndex = 1
                     f.btnCNTLBYTE1.PerformClick()
                     Assert.Equal("Nothing selected", App.Messages.Single())
+                    ' Checking the already selected item counts too.
+                    f.chkListBoxEEwrite.SetItemChecked(1, True)
+                    f.btnCNTLBYTE1.PerformClick()
+                    Assert.Equal(&H4, ChipRegister(&H12, &HFF))
                 End Sub)
     End Sub
 

@@ -24,6 +24,8 @@ Public Class LogTests
                     Assert.Equal(&H33, ChipRegister(&H12, &H6C))
                     enter()
                     Assert.Equal({&HB, &H33}, {ChipRegister(&H12, &H21), ChipRegister(&H12, &H6C)})
+                    f.listBox_LOG.SelectedIndex = -1
+                    enter()
                 End Sub)
     End Sub
 

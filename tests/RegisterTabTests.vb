@@ -151,6 +151,10 @@ Public Class RegisterTabTests
                     f.btnRead93.Button_Read()
                     Assert.Equal({"HIGH", "LOW"}, {f.btnFAULTfive_LATCH_0.Text, f.btnFAULTfive_LATCH_1.Text})
                     Assert.Equal({Color.Lime, Color.Lime}, {f.btnFAULTfive_LATCH_0.BackColor, f.btnFAULTfive_LATCH_1.BackColor})
+                    ' A click rebuilds the byte from the colours; FAULT5 bit 0 shows set as lime.
+                    f.btnFAULTfive_LATCH_1.Button_Write()
+                    f.btnWrite93.Button_Write()
+                    Assert.Equal({"WRITE", "0x5D", "0x03", "OK"}, LastLog(f))
                     SetChip(&H62, &H4)
                     f.btnRead98.Button_Read()
                     Assert.Equal({"LOW", "HIGH"}, {f.btnFAULTfour_LIVE_1.Text, f.btnFAULTfour_LIVE_2.Text})
