@@ -169,7 +169,7 @@ Partial Public Class frmMain
     Private Sub btnBit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBit0.Click, btnBit1.Click, btnBit2.Click, btnBit3.Click, btnBit4.Click, btnBit5.Click, btnBit6.Click, btnBit7.Click, btnBit8.Click, btnBit9.Click, btnBit10.Click, btnBit11.Click
         Dim myindex As Integer
         Dim i As Integer
-        Dim mythreat As Integer = 0
+        Dim manualValue As Integer = 0
 
         myindex = getControlIndex(CType(sender, Button))
         If CType(getControlFromName(Me, "btnBit" & CStr(myindex)), Button).Text = "1" Then
@@ -182,11 +182,11 @@ Partial Public Class frmMain
         For i = 0 To 11
             ' The value is rebuilt from all twelve bit buttons, bit i weighted 2^i. Example: bits
             ' 0 and 3 showing "1" give 9.
-            mythreat = CInt(mythreat + Val(CType(getControlFromName(Me, "btnBit" & CStr(i)), Button).Text) * (2 ^ i))
+            manualValue = CInt(manualValue + Val(CType(getControlFromName(Me, "btnBit" & CStr(i)), Button).Text) * (2 ^ i))
         Next 'i
         ' Setting the value raises txtUpDnManual_ValueChanged, which redraws all twelve buttons
         ' from it.
-        txtUpDnManual.Value = CDec(mythreat)
+        txtUpDnManual.Value = CDec(manualValue)
     End Sub
 
 
