@@ -454,7 +454,7 @@ Partial Public Class frmMain
             ' Setting each CheckState below raises ChkGPIOport_CheckedChanged, which refreshes
             ' CurrentGPIO1/CurrentGPIO2. A later Write GPIO therefore sends back what was read. A
             ' nonzero status leaves the checkboxes unchanged.
-            status = CType(HID, isilhid._HIDmicro).isilhid_getGPIOvalue(CByte(1), gpioA, gpioB)
+            status = HID.isilhid_getGPIOvalue(CByte(1), gpioA, gpioB)
 
             If status = 0 Then
 
@@ -492,7 +492,7 @@ Partial Public Class frmMain
         Dim gpioB As Byte = CurrentGPIO2
 
         Try
-            CType(HID, isilhid._HIDmicro).isilhid_setGPIOvalue(gpioA, gpioB)
+            HID.isilhid_setGPIOvalue(gpioA, gpioB)
         Catch ex As Exception
             MsgBox("Writing GPIO failed: " & ex.Message)
         End Try
