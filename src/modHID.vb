@@ -92,12 +92,12 @@ Public Module modHID
 
     Public Sub i2cNACK()
         Dim NoHIDFound As String = "Please check connections." & vbCrLf & "I2C NACK occured."
-        Dim everything As MsgBoxResult = MsgBox(NoHIDFound, MsgBoxStyle.Exclamation, "Elmerex")
+        MsgBox(NoHIDFound, MsgBoxStyle.Exclamation, "Elmerex")
     End Sub
 
     Public Sub HIDnotConnect()
         Dim NoHIDFound As String = "HID Communication: Error " & status & vbCrLf & "Please check USB and HID connectivity."
-        Dim everything As MsgBoxResult = MsgBox(NoHIDFound, MsgBoxStyle.Exclamation, "Elmerex")
+        MsgBox(NoHIDFound, MsgBoxStyle.Exclamation, "Elmerex")
     End Sub
 
     Public Sub GetDLLinfo()
