@@ -91,8 +91,8 @@ Public Module modHID
     End Function
 
     Public Sub i2cNACK()
-        Dim NoHIDFound As String = "Please check connections." & vbCrLf & "I2C NACK occured."
-        MsgBox(NoHIDFound, MsgBoxStyle.Exclamation, "Elmerex")
+        Dim NACKmessage As String = "Please check connections." & vbCrLf & "I2C NACK occured."
+        MsgBox(NACKmessage, MsgBoxStyle.Exclamation, "Elmerex")
     End Sub
 
     Public Sub HIDnotConnect()
