@@ -113,8 +113,8 @@ Module UARTModule
     End Sub
 
     Public Sub WriteUART(ByVal DataArray() As Integer,
-                         Optional ByVal SOF As Byte = &H7E,
-                         Optional ByVal EOF As Byte = &H7E,
+                         Optional ByVal SOF As Byte = UartSOFValue,
+                         Optional ByVal EOF As Byte = UartEOFValue,
                          Optional ByVal DesAddr As Byte = &H0,
                          Optional ByVal SrcAddr As Byte = &H0,
                          Optional ByVal CRCenable As Boolean = False
