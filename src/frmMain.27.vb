@@ -45,12 +45,7 @@ Partial Public Class frmMain
             Throw ioe
         Catch ex As Exception
             MsgBox("DoAsync exception")
-            Me.Invoke(CType(Sub()
-                                With btnAsync
-                                    .BackColor = Color.OrangeRed
-                                    .Enabled = True
-                                End With
-                            End Sub, MethodInvoker))
+            MarshalAsyncButtonReady()
         End Try
         ' Not reached when the invalid operation catch block rethrows.
         cts = Nothing
@@ -90,12 +85,7 @@ Partial Public Class frmMain
             End While
             ' Both exit paths leave the button enabled so listening can be restarted.
             If cts.IsCancellationRequested Or Not isHIDconnected Then
-                Me.Invoke(CType(Sub()
-                                    With btnAsync
-                                        .BackColor = Color.OrangeRed
-                                        .Enabled = True
-                                    End With
-                                End Sub, MethodInvoker))
+                MarshalAsyncButtonReady()
             End If
 
         Catch oce As OperationCanceledException
@@ -109,4 +99,16 @@ Partial Public Class frmMain
         End Try
         Return tempcounter
     End Function
+
+    ''' <summary>
+    ''' Shows the listen button as stopped and enabled, so listening can be started again.
+    ''' </summary>
+    Private Sub MarshalAsyncButtonReady()
+        Me.Invoke(CType(Sub()
+                            With btnAsync
+                                .BackColor = Color.OrangeRed
+                                .Enabled = True
+                            End With
+                        End Sub, MethodInvoker))
+    End Sub
 End Class
