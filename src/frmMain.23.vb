@@ -132,7 +132,8 @@ Partial Public Class frmMain
 
             End If
 
-            If status = 0 Then
+            ' Without the device nothing was sent, whatever status holds.
+            If status = 0 AndAlso isHIDconnected Then
                 MsgBox("Write All completed.")
             Else
                 MsgBox("Write All terminated.")
@@ -261,7 +262,8 @@ Partial Public Class frmMain
 
             End If
 
-            If status = 0 Then
+            ' Without the device nothing was sent, whatever status holds.
+            If status = 0 AndAlso isHIDconnected Then
                 MsgBox("Read All completed.")
             Else
                 MsgBox("Read All terminated.")
@@ -419,8 +421,8 @@ Partial Public Class frmMain
         Dim Vout As Double
 
         ' Vout = VREF / VFB * code / FullScale. For example, VREF 1.234, VFB 1, FullScale 1024 and
-        ' code 512 give 0.61700. The code is a Decimal, so a FullScale of 0 throws a
-        ' DivideByZeroException here, while a VFB of 0 gives an infinite or NaN result instead.
+        ' code 512 give 0.61700. FullScale is at least 1 here, while a VFB of 0 gives an
+        ' infinite or NaN result.
         Vout = VREF / VFB * CDbl(NumUpDnBUCK1.Value / FullScale)
 
         Return Val(Vout).ToString("#0.00000")
@@ -429,7 +431,7 @@ Partial Public Class frmMain
     Public Sub Calc_MinVout()
 
         ' The Double is converted to Decimal and must lie within the control's Minimum and
-        ' Maximum. A VREF of 0 makes the code infinite, and that conversion fails.
+        ' Maximum.
         numUpDnMinCode.Value = Calc_MinCode()
 
     End Sub
@@ -459,7 +461,8 @@ Partial Public Class frmMain
         ' passes through the same checks once more.
         If numberIsNotValid(txtPMIC_VREF.Text) Then txtPMIC_VREF.Text = "1.234"
         If Val(txtPMIC_VREF.Text) > 2 Then txtPMIC_VREF.Text = "1.234"
-        If Val(txtPMIC_VREF.Text) < 0 Then txtPMIC_VREF.Text = "0"
+        ' A VREF of 0 or below would make the minimum code infinite, so it resets too.
+        If Val(txtPMIC_VREF.Text) <= 0 Then txtPMIC_VREF.Text = "1.234"
         ' Only the minimum code is recalculated here, not txtBUCK1.
         If preventTxtBox = False Then Calc_MinVout()
 
@@ -477,9 +480,9 @@ Partial Public Class frmMain
     Private Sub txtPMIC_FullScale_TextChanged(sender As Object, e As EventArgs) Handles txtPMIC_FullScale.TextChanged
         If preventInputPause = False Then Pause(800)
         If numberIsNotValid(txtPMIC_FullScale.Text) Then txtPMIC_FullScale.Text = "1024"
-        ' Negative values clamp to 0, which later makes the output division fail.
+        ' Values below 1 reset as well, since the output is divided by FullScale.
         If Val(txtPMIC_FullScale.Text) > 1024 Then txtPMIC_FullScale.Text = "1024"
-        If Val(txtPMIC_FullScale.Text) < 0 Then txtPMIC_FullScale.Text = "0"
+        If Val(txtPMIC_FullScale.Text) < 1 Then txtPMIC_FullScale.Text = "1024"
         If preventTxtBox = False Then Calc_MinVout()
     End Sub
 

@@ -99,7 +99,7 @@ Public Class BulkFileTests
     End Sub
 
     <Fact>
-    Public Sub FailedTransferTerminatesReadAllAndWriteAll()
+    Public Sub FailedTransferOrNoDeviceTerminatesReadAllAndWriteAll()
         App.Run(Sub(f)
                     f.chkBox_FindAddr_RWall.Checked = False
                     I2CRTCaddress = &H55
@@ -109,7 +109,16 @@ Public Class BulkFileTests
                     Finally
                         I2CRTCaddress = &H6F
                     End Try
-                    Assert.Equal({"Read All terminated.", "Write All terminated."}, App.Messages.Where(Function(m) m.Contains(" All ")).ToArray())
+                    ' No device: the connection was cancelled and a later access cleared status.
+                    isHIDconnected = False
+                    modHID.status = 0
+                    Try
+                        f.btnReadAllReg.PerformClick()
+                        f.btnWriteAllReg.PerformClick()
+                    Finally
+                        isHIDconnected = True
+                    End Try
+                    Assert.Equal({"Read All terminated.", "Write All terminated.", "Read All terminated.", "Write All terminated."}, App.Messages.Where(Function(m) m.Contains(" All ")).ToArray())
                 End Sub)
     End Sub
 
